@@ -8,22 +8,22 @@ Public Class Form1
 
     Private Sub BtnIciBosHesapla_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnIciBosHesapla.Click
 
-        ' These are diameters, not radii, hence the /4 below. mm/1000 gives metres for the weight
-        ' and mm/10 gives cm for the cm² area. Val turns non-numeric text into 0.
-        Dim R1 As Double = Val(TxtIcibosDdisCap.Text) / 1000
-        Dim R12 As Double = Val(TxtIcibosDdisCap.Text) / 10
-        Dim R2 As Double = Val(TxtIcibosDicCap.Text) / 1000
-        Dim R22 As Double = Val(TxtIcibosDicCap.Text) / 10
-        TxtIciBosAgirlik.Text = FormatNumber(Math.PI * (R1 ^ 2 - R2 ^ 2) * (TxtIcibosBoy.Text / 100) * TxtOzagirlik.Text * TxtIciBosAdet.Text / 4, 3)
-        TxtIciBosKesAlan.Text = FormatNumber(Math.PI * (R12 ^ 2 - R22 ^ 2) / 4 * TxtIciBosAdet.Text, 3)
+        ' D1 and D2 are the outer and inner diameters, hence the /4 below. mm/1000 gives metres
+        ' for the weight and mm/10 gives cm for the cm² area. Val turns non-numeric text into 0.
+        Dim D1 As Double = Val(TxtIcibosDdisCap.Text) / 1000
+        Dim D1cm As Double = Val(TxtIcibosDdisCap.Text) / 10
+        Dim D2 As Double = Val(TxtIcibosDicCap.Text) / 1000
+        Dim D2cm As Double = Val(TxtIcibosDicCap.Text) / 10
+        TxtIciBosAgirlik.Text = FormatNumber(Math.PI * (D1 ^ 2 - D2 ^ 2) * (TxtIcibosBoy.Text / 100) * TxtOzagirlik.Text * TxtIciBosAdet.Text / 4, 3)
+        TxtIciBosKesAlan.Text = FormatNumber(Math.PI * (D1cm ^ 2 - D2cm ^ 2) / 4 * TxtIciBosAdet.Text, 3)
 
     End Sub
 
     Private Sub BtnTxtIciDoluH_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnTxtIciDoluH.Click
-        Dim R1 As Double = Val(TxtIciDoluCap.Text) / 1000
-        Dim R1cm As Double = Val(TxtIciDoluCap.Text) / 10
-        TxtIciDoluAgirlik.Text = FormatNumber(Math.PI * R1 ^ 2 * (TxtIciDoluBoy.Text / 100) * TxtOzagirlik.Text * TxtIciDoluAdet.Text / 4, 3)
-        TxtIciDoluAlan.Text = FormatNumber(Math.PI * R1cm ^ 2 * TxtIciDoluAdet.Text / 4, 3)
+        Dim D1 As Double = Val(TxtIciDoluCap.Text) / 1000
+        Dim D1cm As Double = Val(TxtIciDoluCap.Text) / 10
+        TxtIciDoluAgirlik.Text = FormatNumber(Math.PI * D1 ^ 2 * (TxtIciDoluBoy.Text / 100) * TxtOzagirlik.Text * TxtIciDoluAdet.Text / 4, 3)
+        TxtIciDoluAlan.Text = FormatNumber(Math.PI * D1cm ^ 2 * TxtIciDoluAdet.Text / 4, 3)
     End Sub
 
     Private Sub BtnKutuAgirlikH_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnKutuAgirlikH.Click
