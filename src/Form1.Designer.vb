@@ -47,7 +47,7 @@ Partial Class Form1
         Me.TxtIcibosDdisCap = New System.Windows.Forms.TextBox()
         Me.Label11 = New System.Windows.Forms.Label()
         Me.Label12 = New System.Windows.Forms.Label()
-        Me.BtnTxtIciDoluH = New System.Windows.Forms.Button()
+        Me.BtnIciDoluH = New System.Windows.Forms.Button()
         Me.TxtIciDoluAgirlik = New System.Windows.Forms.TextBox()
         Me.Label13 = New System.Windows.Forms.Label()
         Me.TxtIciDoluBoy = New System.Windows.Forms.TextBox()
@@ -293,14 +293,14 @@ Partial Class Form1
         Me.Label12.TabIndex = 11
         Me.Label12.Text = "İçi boş daire kesit"
         '
-        'BtnTxtIciDoluH
+        'BtnIciDoluH
         '
-        Me.BtnTxtIciDoluH.Location = New System.Drawing.Point(342, 198)
-        Me.BtnTxtIciDoluH.Name = "BtnTxtIciDoluH"
-        Me.BtnTxtIciDoluH.Size = New System.Drawing.Size(36, 35)
-        Me.BtnTxtIciDoluH.TabIndex = 30
-        Me.BtnTxtIciDoluH.Text = "H"
-        Me.BtnTxtIciDoluH.UseVisualStyleBackColor = True
+        Me.BtnIciDoluH.Location = New System.Drawing.Point(342, 198)
+        Me.BtnIciDoluH.Name = "BtnIciDoluH"
+        Me.BtnIciDoluH.Size = New System.Drawing.Size(36, 35)
+        Me.BtnIciDoluH.TabIndex = 30
+        Me.BtnIciDoluH.Text = "H"
+        Me.BtnIciDoluH.UseVisualStyleBackColor = True
         '
         'TxtIciDoluAgirlik
         '
@@ -590,7 +590,7 @@ Partial Class Form1
         Me.Controls.Add(Me.TxtKutuEn)
         Me.Controls.Add(Me.Label20)
         Me.Controls.Add(Me.Label21)
-        Me.Controls.Add(Me.BtnTxtIciDoluH)
+        Me.Controls.Add(Me.BtnIciDoluH)
         Me.Controls.Add(Me.TxtIciDoluAgirlik)
         Me.Controls.Add(Me.Label13)
         Me.Controls.Add(Me.TxtIciDoluBoy)
@@ -652,7 +652,7 @@ Partial Class Form1
     Friend WithEvents TxtIcibosDdisCap As System.Windows.Forms.TextBox
     Friend WithEvents Label11 As System.Windows.Forms.Label
     Friend WithEvents Label12 As System.Windows.Forms.Label
-    Friend WithEvents BtnTxtIciDoluH As System.Windows.Forms.Button
+    Friend WithEvents BtnIciDoluH As System.Windows.Forms.Button
     Friend WithEvents TxtIciDoluAgirlik As System.Windows.Forms.TextBox
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents TxtIciDoluBoy As System.Windows.Forms.TextBox

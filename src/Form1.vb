@@ -19,7 +19,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub BtnTxtIciDoluH_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnTxtIciDoluH.Click
+    Private Sub BtnIciDoluH_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles BtnIciDoluH.Click
         Dim D1 As Double = Val(TxtIciDoluCap.Text) / 1000
         Dim D1cm As Double = Val(TxtIciDoluCap.Text) / 10
         TxtIciDoluAgirlik.Text = FormatNumber(Math.PI * D1 ^ 2 * (TxtIciDoluBoy.Text / 100) * TxtOzagirlik.Text * TxtIciDoluAdet.Text / 4, 3)

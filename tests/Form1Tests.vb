@@ -51,7 +51,7 @@ Public Class Form1Tests
         SetFields("TxtIcibosDdisCap", "20", "TxtIcibosDicCap", "", "TxtIcibosBoy", "50", "TxtIciBosAdet", "3",
                   "TxtIciDoluCap", "20", "TxtIciDoluBoy", "50", "TxtIciDoluAdet", "3")
         Click("BtnIciBosHesapla")
-        Click("BtnTxtIciDoluH")
+        Click("BtnIciDoluH")
         Assert.Equal(FormatNumber(3.698, 3), Field("TxtIciBosAgirlik").Text)
         Assert.Equal(FormatNumber(9.425, 3), Field("TxtIciBosKesAlan").Text)
         Assert.Equal(Field("TxtIciDoluAgirlik").Text, Field("TxtIciBosAgirlik").Text)
@@ -61,7 +61,7 @@ Public Class Form1Tests
     <Fact>
     Public Sub SolidRoundBarDefaults()
         ' π/4 · 14² mm² = 153.938 mm² = 1.539 cm²; × 1 m × 7848 kg/m³ = 1.208 kg.
-        Click("BtnTxtIciDoluH")
+        Click("BtnIciDoluH")
         Assert.Equal(FormatNumber(1.208, 3), Field("TxtIciDoluAgirlik").Text)
         Assert.Equal(FormatNumber(1.539, 3), Field("TxtIciDoluAlan").Text)
     End Sub
